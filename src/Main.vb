@@ -10,6 +10,11 @@ Public Class Main
         My.Forms.BitDsp.Owner = Me
     End Sub
 
+    ' セル (i, j) の位置 (BitDsp と同じ配置)
+    Private Function Cell(ByVal i As Integer, ByVal j As Integer) As Rectangle
+        Return New Rectangle(i * BitSize + 10, j * BitSize + 10, BitSize, BitSize)
+    End Function
+
     ' グリッドの表示
     Private Sub PictureBox_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBox.Paint
         Dim i, j As Integer
@@ -17,9 +22,9 @@ Public Class Main
         For i = 0 To GridYoko - 1
             For j = 0 To GridTate - 1
                 If MapData(i, j) = 1 Then
-                    e.Graphics.FillRectangle(Brushes.Black, i * BitSize + 10, j * BitSize + 10, BitSize, BitSize)
+                    e.Graphics.FillRectangle(Brushes.Black, Cell(i, j))
                 End If
-                e.Graphics.DrawRectangle(Pens.Gray, i * BitSize + 10, j * BitSize + 10, BitSize, BitSize)
+                e.Graphics.DrawRectangle(Pens.Gray, Cell(i, j))
             Next
         Next
     End Sub
@@ -30,7 +35,7 @@ Public Class Main
 
         For i = 0 To GridYoko - 1
             For j = 0 To GridTate - 1
-                If New Rectangle(i * BitSize + 10, j * BitSize + 10, BitSize, BitSize).Contains(e.Location) Then
+                If Cell(i, j).Contains(e.Location) Then
                     MapData(i, j) = If(MapData(i, j) = 1, 0, 1)
                     ReDraw()
                 End If
@@ -60,7 +65,7 @@ Public Class Main
     Private Sub MojiInput_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MojiInput.Click
         Dim i, j As Integer
 
-        Input("フォントにする漢字を入力して下さい。")
+        ShowInput("フォントにする漢字を入力して下さい。")
         ' 入力した文字をグリッドの大きさの画像に描き、黒い点をドットにする
         Using Bmp As New Bitmap(GridYoko, GridTate), G As Graphics = Graphics.FromImage(Bmp), F As New Font("MS UI Gothic", GridTate, FontStyle.Regular, GraphicsUnit.Pixel)
             G.Clear(Color.White)
@@ -75,7 +80,7 @@ Public Class Main
     End Sub
 
     ' 入力フォームの表示 (入力内容は InputData に返る)
-    Private Sub Input(ByVal Prompt As String)
+    Private Sub ShowInput(ByVal Prompt As String)
         InputData = Prompt
         Using F As New InputForm
             F.ShowDialog()
@@ -84,7 +89,7 @@ Public Class Main
 
     ' ドットの大きさ
     Private Sub DotSize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DotSize.Click
-        Input("ドットの大きさを入力して下さい。")
+        ShowInput("ドットの大きさを入力して下さい。")
         BitSize = CInt(InputData)
         ReDraw()
     End Sub
