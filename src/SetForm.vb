@@ -30,12 +30,11 @@ Public Class SetForm
     '----------------------------------------------------------------------------------------------------------------
     Private Sub Decision_Click(sender As System.Object, e As System.EventArgs) Handles Decision.Click
 
-        ' Typed input skips the step of 8, so 20 gives M = 4 and is refused; only multiples of 8
-        ' from 8 to 64 pass.
-        Dim M As Decimal = Tate.Value Mod 8
+        ' Typed input skips the step of 8, so 20 leaves a remainder of 4 and is refused; only
+        ' multiples of 8 from 8 to 64 pass.
         Dim i, j As Integer
 
-        If M = 0 Then
+        If Tate.Value Mod Tate.Increment = 0 Then
             Main.GridYoko = Yoko.Value
             Main.GridTate = Tate.Value
 
@@ -53,8 +52,7 @@ Public Class SetForm
 
             If Main.BitDsp.Checked Then
                 ' Relies on the bit view being Main's first owned form.
-                Dim Child As Form = Main.OwnedForms(0)
-                Child.Refresh()
+                Main.OwnedForms(0).Refresh()
             End If
 
         Else
