@@ -1,7 +1,7 @@
 Namespace My.Resources
     
     '''<summary>
-    '''  – A strongly-typed resource class, for looking up localized strings, etc.
+    '''  A strongly-typed resource class, for looking up localized strings, etc.
     '''</summary>
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Resources.Tools.StronglyTypedResourceBuilder", "4.0.0.0"), _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
