@@ -19,6 +19,11 @@ Public MustInherit Class FormTest
         GetType(Control).GetMethod(Name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(C, {E})
     End Sub
 
+    ' セル (i, j) の中央をクリックする
+    Protected Sub ClickCell(ByVal i As Integer, ByVal j As Integer)
+        Raise(M.PictureBox, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, i * M.BitSize + 10 + M.BitSize \ 2, j * M.BitSize + 10 + M.BitSize \ 2, 0))
+    End Sub
+
     ' 次に開いた T 型のダイアログ (最後に開いたモーダルのフォーム) に Act を行う
     Protected Shared Sub OnDialog(Of T As Form)(ByVal Act As Action(Of T))
         Dim H As EventHandler = Nothing

@@ -1,11 +1,6 @@
 Public Class MainTests
     Inherits FormTest
 
-    ' セル (i, j) の中央をクリックする
-    Private Sub ClickCell(ByVal i As Integer, ByVal j As Integer)
-        Raise(M.PictureBox, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, i * M.BitSize + 10 + M.BitSize \ 2, j * M.BitSize + 10 + M.BitSize \ 2, 0))
-    End Sub
-
     <Fact>
     Public Sub OpensWithGrid()
         Using Bmp As New Bitmap(M.PictureBox.Width, M.PictureBox.Height)

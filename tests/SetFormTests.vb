@@ -64,7 +64,7 @@ Public Class SetFormTests
         Setting(24, 24, False, "Decision")
         Assert.True(Paints > 0)
         Paints = 0
-        Raise(M.PictureBox, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 14, 14, 0))
+        ClickCell(0, 0)
         Assert.True(Paints > 0)
         M.BitDsp.PerformClick()
         Assert.False(View.Visible)
